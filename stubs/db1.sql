@@ -10,7 +10,7 @@ CREATE TABLE Logger (
     craft TEXT,
     airline TEXT,
     info TEXT,
-    Day_Hours REAL,
-    Night_Hours REAL,
-    Total_Hours REAL
+    Day_Hours DOUBLE,
+    Night_Hours DOUBLE,
+    Total_Hours DOUBLE
 );
