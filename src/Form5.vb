@@ -12,6 +12,7 @@ Public Class Form5
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        Me.LoggerBindingSource.EndEdit()
         Me.LoggerTableAdapter.Update(Me.DataSet1.Logger)
     End Sub
 
