@@ -2,8 +2,7 @@ Option Strict Off
 Option Explicit On
 
 
-<Global.System.Serializable(), _
- Global.System.ComponentModel.DesignerCategoryAttribute("code"), _
+<Global.System.ComponentModel.DesignerCategoryAttribute("code"), _
  Global.System.ComponentModel.ToolboxItem(True), _
  Global.System.Xml.Serialization.XmlRootAttribute("DataSet1")> _
 Partial Public Class DataSet1
@@ -34,7 +33,6 @@ Partial Public Class DataSet1
         MyBase.Tables.Add(Me.tableLogger)
     End Sub
 
-    <Global.System.Serializable()> _
     Partial Public Class LoggerDataTable
         Inherits Global.System.Data.DataTable
 
