@@ -65,6 +65,13 @@ Public Class FlightLogTests
         Return CStr(stored.Logger.Rows(0)("s_icao"))
     End Function
 
+    ''' <summary>Form5 opened from the main window, the first flight's start changed in the grid and not saved.</summary>
+    Private Shared Function FlightLogWithAnEditedStart() As Form
+        Dim form As Form = OpenFromMainWindow(Of WindowsApplication1.Form5)("View Flight Log")
+        Grid(form).Rows(0).Cells(1).Value = "LFPG"
+        Return form
+    End Function
+
     <Fact>
     Public Sub ViewFlightLogFillsTheGridWithTheStoredFlights()
         Dim log As DataGridView = Grid(OpenFromMainWindow(Of WindowsApplication1.Form5)("View Flight Log"))
@@ -76,8 +83,7 @@ Public Class FlightLogTests
 
     <Fact>
     Public Sub SaveAllChangesWritesAnEditedCellToTheDatabase()
-        Dim form As Form = OpenFromMainWindow(Of WindowsApplication1.Form5)("View Flight Log")
-        Grid(form).Rows(0).Cells(1).Value = "LFPG"
+        Dim form As Form = FlightLogWithAnEditedStart()
 
         ClickButton(form, "Save All Changes")
 
@@ -86,8 +92,7 @@ Public Class FlightLogTests
 
     <Fact>
     Public Sub RefreshDiscardsAnUnsavedEdit()
-        Dim form As Form = OpenFromMainWindow(Of WindowsApplication1.Form5)("View Flight Log")
-        Grid(form).Rows(0).Cells(1).Value = "LFPG"
+        Dim form As Form = FlightLogWithAnEditedStart()
 
         ClickButton(form, "Refresh")
 
